@@ -89,6 +89,20 @@ Public Class Form1
     End Sub
 
     Private Sub SetToolTip()
+        ToolTip1.SetToolTip(Sample1, "Starts DRADEFEN and KARL of the example ""Counting""")
+        ToolTip1.SetToolTip(Sample2, "Starts DRADEFEN and KARL of the example ""Discussing""")
+        ToolTip1.SetToolTip(Sample3, "Starts KARL and DRADEFEN of the example ""Listening""")
+        ToolTip1.SetToolTip(Sample4, "Starts DRADEFEN and KARL of the example ""Messaging""")
+        ToolTip1.SetToolTip(Tool1, "Starts the tool " & cEasyView)
+        ToolTip1.SetToolTip(Tool2, "Starts the tool " & cEasyList)
+        ToolTip1.SetToolTip(Tool3, "Starts the tool " & cEasyLogger)
+        ToolTip1.SetToolTip(Tool4, "Starts the tool " & cDeclareLive)
+        ToolTip1.SetToolTip(Tool5, "Starts the tool " & cEasyPipe)
+        ToolTip1.SetToolTip(Tool6, "Starts the tool " & cNodeManager)
+        ToolTip1.SetToolTip(tool7, "Opens the beWISE Tools Manual")
+        ToolTip1.SetToolTip(System1, "Opens the beWISE Programming Guide")
+        ToolTip1.SetToolTip(System3, "Registers beWISE")
+        ToolTip1.SetToolTip(System4, "Stops all beWISE programs and unloads all beWISE DLLs")
     End Sub
 
     Private Sub text_init()
