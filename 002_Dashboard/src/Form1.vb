@@ -99,10 +99,10 @@ Public Class Form1
         ToolTip1.SetToolTip(Tool4, "Starts the tool " & cDeclareLive)
         ToolTip1.SetToolTip(Tool5, "Starts the tool " & cEasyPipe)
         ToolTip1.SetToolTip(Tool6, "Starts the tool " & cNodeManager)
-        ToolTip1.SetToolTip(tool7, "Opens the beWISE Tools Manual")
-        ToolTip1.SetToolTip(System1, "Opens the beWISE Programming Guide")
-        ToolTip1.SetToolTip(System3, "Registers beWISE")
-        ToolTip1.SetToolTip(System4, "Stops all beWISE programs and unloads all beWISE DLLs")
+        ToolTip1.SetToolTip(tool7, "Opens the tools manual beWISEToolsManual.chm")
+        ToolTip1.SetToolTip(System1, "Opens the programming guide beWISEProgGuide.chm")
+        ToolTip1.SetToolTip(System3, "Starts beWISEreg.exe to register beWISE")
+        ToolTip1.SetToolTip(System4, "Starts beWISEstop.exe to stop all beWISE programs and unload all beWISE DLLs")
     End Sub
 
     Private Sub text_init()
