@@ -58,11 +58,12 @@ Public Class DashboardTests
 
     <Fact>
     Public Sub UnderAPaidEditionEveryButtonStartsItsFile()
-        Dim files = {"Docu/beWISEProgGuide.chm", "Docu/beWISEToolsManual.chm", "beWISEreg.exe", "beWISEstop.exe",
-                     "Tools/EasyView/EasyView/bin/Release/EasyView.exe", "Tools/bin/EasyView.exe", "Tools/bin/EasyList.exe", "Tools/bin/EasyLogger.exe",
-                     "Tools/bin/DeclareLive.exe", "Tools/bin/EasyPipe.exe", "Tools/NodeManager/NodeManager/bin/Release/NodeManager.exe"}
-        Dim samples = {"Counting", "Discussing", "Listening", "Messaging"}
-        For Each name In files.Concat(samples.SelectMany(Function(s) {s & "/DRADEFEN/bin/Release/DRADEFEN.exe", s & "/KARL/bin/Release/KARL.exe"}.Select(Function(f) "VB.NET.Samples/" & f)))
+        Dim samples = {"Counting", "Discussing", "Listening", "Messaging"}.SelectMany(Function(s) {"DRADEFEN", "KARL"}.Select(Function(p) "VB.NET.Samples/" & s & "/" & p & "/bin/Release/" & p & ".exe"))
+        Dim started = {"Docu/beWISEProgGuide.chm", "Docu/beWISEToolsManual.chm", "beWISEreg.exe", "beWISEstop.exe",
+                       "Tools/EasyView/EasyView/bin/Release/EasyView.exe", "Tools/bin/EasyList.exe", "Tools/bin/EasyLogger.exe",
+                       "Tools/bin/DeclareLive.exe", "Tools/bin/EasyPipe.exe", "Tools/NodeManager/NodeManager/bin/Release/NodeManager.exe"}.Concat(samples).ToArray()
+        ' EasyView stands in both places: only the first may start.
+        For Each name In started.Concat({"Tools/bin/EasyView.exe"})
             Recorder(root, "Landevex/" & name)
         Next
         BrowserOnPath(root)
@@ -78,8 +79,7 @@ Public Class DashboardTests
             Answer("Yes")
             form.System4.PerformClick()
             form.ToolStripStatusLabel2.PerformClick()
-            Dim expected = files.Where(Function(f) f <> "Tools/bin/EasyView.exe").Select(Function(f) "Landevex/" & f & If(f = "beWISEreg.exe", " REGISTER", " ")).
-                Concat(samples.SelectMany(Function(s) {"DRADEFEN", "KARL"}.Select(Function(p) "Landevex/VB.NET.Samples/" & s & "/" & p & "/bin/Release/" & p & ".exe "))).
+            Dim expected = started.Select(Function(f) "Landevex/" & f & If(f = "beWISEreg.exe", " REGISTER", " ")).
                 Concat({"IEXPLORE.EXE http://www.landevex.example"}).OrderBy(Function(l) l, StringComparer.Ordinal)
             Assert.Equal(expected, Recorded(root, expected.Count()))
             Assert.True(form.ToolStripStatusLabel2.LinkVisited)
