@@ -66,13 +66,11 @@ Public Class Form1
     ''' first, then \Tools\bin\EasyView.exe.
     ''' </summary>
     Private Function ToolExe(ByVal mTool As String) As String
-        Dim tempstrg, mAppl As String
+        Dim mAppl As String
 
-        tempstrg = "\Tools\" & mTool & "\" & mTool & "\bin\Release\" & mTool & ".exe"
-        mAppl = MyPrograms + tempstrg
+        mAppl = MyPrograms & "\Tools\" & mTool & "\" & mTool & "\bin\Release\" & mTool & ".exe"
         If My.Computer.FileSystem.FileExists(mAppl) = False Then
-            tempstrg = "\Tools\bin\" & mTool & ".exe"
-            mAppl = MyPrograms + tempstrg
+            mAppl = MyPrograms & "\Tools\bin\" & mTool & ".exe"
             If My.Computer.FileSystem.FileExists(mAppl) = False Then
                 mAppl = ""
             End If
