@@ -42,7 +42,7 @@ Public Class DRADEFEN
 #Region "CODE - TOOLSTRIP"
     Private Sub PopulateToolStrip()
         ToolStripStatusLabel1.Text = "Version " + My.Application.Info.Version.ToString + " "
-        ToolStripStatusLabel3.Text = My.Application.Info.Copyright.ToString + " " + My.Application.Info.CompanyName.ToString + "   "
+        ToolStripStatusLabel3.Text = My.Application.Info.Copyright + " " + My.Application.Info.CompanyName + "   "
         ' Landevex Link
         ToolStripStatusLabel2.IsLink = True
         ToolStripStatusLabel2.LinkBehavior = System.Windows.Forms.LinkBehavior.AlwaysUnderline

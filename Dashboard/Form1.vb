@@ -107,10 +107,10 @@ Public Class Form1
         Me.Text = "beWISE - Dashboard"
         ' Replaces the designer's placeholder text with the product name and version from the Info
         ' object.
-        Info1.Text = "beWISE " + beWiseInfo.beWISE_ProductName() + " " + beWiseInfo.beWISE_Version() + ""
+        Info1.Text = "beWISE " + beWiseInfo.beWISE_ProductName() + " " + beWiseInfo.beWISE_Version()
         ' Shows this launcher's own assembly version, not the product version shown in Info1.
         ToolStripStatusLabel1.Text = "Version " & My.Application.Info.Version.ToString & " "
-        ToolStripStatusLabel3.Text = My.Application.Info.Copyright.ToString & " " & My.Application.Info.CompanyName.ToString & "   "
+        ToolStripStatusLabel3.Text = My.Application.Info.Copyright & " " & My.Application.Info.CompanyName & "   "
         ToolStripStatusLabel2.IsLink = True
         ToolStripStatusLabel2.LinkBehavior = LinkBehavior.AlwaysUnderline
         ToolStripStatusLabel2.Tag = "http://www.landevex.example"
