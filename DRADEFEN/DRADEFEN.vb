@@ -12,7 +12,7 @@ Public Class DRADEFEN
     ''' Fills the status bar first, then creates the named integer variable "EdelweissFound" through
     ''' the beWISE factory.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DRADEFEN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Populating the Tool Strip.
         ' *****************************************
         PopulateToolStrip()
